@@ -16,7 +16,7 @@ Partial Class startup
     ''' <summary>
     ''' All four radio buttons share the form as container, so at most one is checked.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectButton.Click
+    Private Sub SelectButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectButton.Click
      
         'win7_x86
         If Win7_x86.Checked = True Then
